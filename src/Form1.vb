@@ -18,11 +18,11 @@ Public Class Form1
     End Sub
 
     ''' <summary>
-    ''' Capitalises only the first character and always appends a full stop. An empty template
-    ''' throws at Substring(0, 1).
+    ''' Capitalises only the first character and always appends a full stop, so an empty template
+    ''' gives a lone full stop.
     ''' </summary>
     Private Function punctuation(ByVal original_string As String) As String
-        Return UCase(original_string.Substring(0, 1)) & original_string.Substring(1, original_string.Length - 1) & "."
+        Return UCase(Mid(original_string, 1, 1)) & Mid(original_string, 2) & "."
     End Function
 
     Private Function replacee(ByVal original_string As String) As String  'Does the replacing of keywords with various random words

@@ -31,6 +31,8 @@ Public Class Form1Tests
         ' Pronoun before noun and adverb before verb, or "pronoun" turns into "prodog".
         Using form As Form = Open(Lists("big" & vbCrLf))
             Assert.Equal("The big dog ran slowly under she why.", Sentence(form, "the adjective noun verb adverb preposition pronoun question word"))
+            ' An empty box has no first letter to capitalise, and must not crash the click.
+            Assert.Equal(".", Sentence(form, ""))
         End Using
     End Sub
 
