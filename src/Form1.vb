@@ -58,7 +58,9 @@ Public Class Form1
 
     Private Function takeoutblank(ByVal original_string As String) As String  'Gets rid of blank lines
         Dim output_string As String
-        output_string = original_string
+        ' Bare line feeds become CR LF, and a line break is added after the last word, since
+        ' convert needs one after every word; the loop below drops it if the file already had one.
+        output_string = Replace(Replace(original_string, ControlChars.NewLine, ControlChars.Lf), ControlChars.Lf, ControlChars.NewLine) & ControlChars.NewLine
         ' One Replace pass turns three line breaks into two, so it repeats until no doubled break
         ' is left.
         Do While InStr(output_string, ControlChars.NewLine & ControlChars.NewLine) <> Nothing
@@ -69,7 +71,7 @@ Public Class Form1
 
     ''' <summary>
     ''' Each entry is the text before a line break, so every word, the last included, must end with
-    ''' a line break. A file with no line break gives an empty array.
+    ''' a line break, as takeoutblank sees to. A string with no line break gives an empty array.
     ''' </summary>
     Private Function convert(ByVal original_string As String) 'Converts the giant string into an array
         Dim length, currentpos, c, i As Integer
