@@ -129,10 +129,7 @@ Public Class Form1
     End Sub
 
     Private Sub Button1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button1.Click
-        Dim original_string, output_string As String
-        original_string = TextBox2.Text
-        output_string = punctuation(replacee(original_string))
-        lblText.Text = output_string
+        lblText.Text = punctuation(replacee(TextBox2.Text))
     End Sub
 
     Private Sub Button2_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Button2.Click
