@@ -74,23 +74,23 @@ Public Class Form1
     ''' a line break, as takeoutblank sees to. A string with no line break gives an empty array.
     ''' </summary>
     Private Function convert(ByVal original_string As String) 'Converts the giant string into an array
-        Dim length, currentpos, c, i As Integer
-        length = InStr(original_string, ControlChars.NewLine)
-        Do While length <> Nothing
-            length = InStr(length + 1, original_string, ControlChars.NewLine)
+        Dim breakpos, currentpos, c, i As Integer
+        breakpos = InStr(original_string, ControlChars.NewLine)
+        Do While breakpos <> Nothing
+            breakpos = InStr(breakpos + 1, original_string, ControlChars.NewLine)
             c = c + 1
         Loop
         Dim output_array(c - 1) As String 'Arrays can't be initialised until the size is known
         currentpos = 0
         For i = 0 To c - 1
-            length = InStr(length + 1, original_string, ControlChars.NewLine)
-            If length = 0 Then
-                length = original_string.Length + 1
+            breakpos = InStr(breakpos + 1, original_string, ControlChars.NewLine)
+            If breakpos = 0 Then
+                breakpos = original_string.Length + 1
             End If
-            output_array(i) = original_string.Substring(currentpos, length - currentpos - 1)
-            ' Length is the 1-based position of the carriage return, so length + 1 is the 0-based
-            ' start just past the line feed.
-            currentpos = length + 1
+            output_array(i) = original_string.Substring(currentpos, breakpos - currentpos - 1)
+            ' breakpos is the 1-based position of the carriage return, so breakpos + 1 is the
+            ' 0-based start just past the line feed.
+            currentpos = breakpos + 1
         Next
         Return output_array
     End Function
